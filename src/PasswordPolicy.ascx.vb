@@ -49,10 +49,10 @@ Partial Class UserControls_PasswordPolicy
 
         Dim oDtResult As DataSet
         Dim oDtType As New DataTable
+        'Create WCF object
+        Dim oAuthentication As New AuthenticationClient
 
         Try
-            'Create WCF object
-            Dim oAuthentication As New AuthenticationClient
             'Assign Data
             oDtResult = oAuthentication.GetLoginPloicy
 
@@ -227,6 +227,8 @@ Partial Class UserControls_PasswordPolicy
                 uxtrNoRecord.Visible = False
             End If
         Catch ex As Exception
+            ' A failed call skips Close above, so the channel is aborted here.
+            oAuthentication.Abort()
             Throw ex
         End Try
     End Sub
