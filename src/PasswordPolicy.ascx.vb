@@ -48,7 +48,7 @@ Partial Class UserControls_PasswordPolicy
         Response.Cache.SetAllowResponseInBrowserHistory(False)
 
         Dim oDtResult As DataSet
-        Dim oDtType As New DataTable
+        Dim oDtPolicy As DataTable
         'Create WCF object
         Dim oAuthentication As New AuthenticationClient
 
@@ -61,15 +61,15 @@ Partial Class UserControls_PasswordPolicy
             oAuthentication.Close()
 
             'Get Data Table
-            oDtType = oDtResult.Tables(0)
+            oDtPolicy = oDtResult.Tables(0)
 
             ' Only the first row of the policy table is read, and any further rows are ignored. An
             ' empty table hides the four character labels here, and the no-record row is shown
             ' further down.
-            If oDtType.Rows.Count > 0 Then
+            If oDtPolicy.Rows.Count > 0 Then
 
                 'Assign Row
-                With oDtType.Rows(0)
+                With oDtPolicy.Rows(0)
                     'Password Small Character Policy
                     If CBool(.Item("IsPasswordSmallChar")) Then
                         uxltlLowerCase.Visible = True
@@ -219,7 +219,7 @@ Partial Class UserControls_PasswordPolicy
 
             ' This check must stay after the two property checks because it overrides them. With
             ' no policy row, both sections are hidden whatever the host set.
-            If oDtType.Rows.Count = 0 Then
+            If oDtPolicy.Rows.Count = 0 Then
                 uxtrPassword.Visible = False
                 uxtrUserName.Visible = False
                 uxtrNoRecord.Visible = True
